@@ -45,6 +45,11 @@ Public Class PrintTests
         Return preview.GetPreviewPageInfo().Select(Function(p) p.Image).ToArray()
     End Function
 
+    Private Shared Function Labels(form As 印刷) As String()
+        Return {form.basuryoukinn.Text, form.kousokuryoukinn.Text, form.DayCountValue.Text, form.basugoukeiryoukinn.Text,
+                form.Lotona.Text, form.Lkodomo.Text, form.AdultCountValue.Text, form.ChildCountValue.Text}
+    End Function
+
     Private Shared Function Pixels(page As Image, area As Rectangle) As Integer()
         Dim bitmap As New Bitmap(page)
         Return (From y In Enumerable.Range(area.Top, area.Height)
@@ -61,10 +66,7 @@ Public Class PrintTests
     Public Sub Open_ShowsFaresAndCounts()
         Dim form = Open()
         Assert.Equal(Format(Today, "yyyy年M月d日"), form.hizuke.Text)
-        Assert.Equal({"￥3000", "￥1000", "3", "￥12000", "￥1500", "￥750", "20人", "5人"},
-                     {form.basuryoukinn.Text, form.kousokuryoukinn.Text, form.DayCountValue.Text,
-                      form.basugoukeiryoukinn.Text, form.Lotona.Text, form.Lkodomo.Text,
-                      form.AdultCountValue.Text, form.ChildCountValue.Text})
+        Assert.Equal({"￥3000", "￥1000", "3", "￥12000", "￥1500", "￥750", "20人", "5人"}, Labels(form))
     End Sub
 
     <Fact>
@@ -73,10 +75,7 @@ Public Class PrintTests
         Save("ninnzuu", "")
         Dim form = Open()
         Assert.True(File.Exists(Path.Combine(workDir, "データ", "kinngaku.ini")))
-        Assert.Equal({"￥", "￥", "3", "￥", "￥", "￥", "人", "人"},
-                     {form.basuryoukinn.Text, form.kousokuryoukinn.Text, form.DayCountValue.Text,
-                      form.basugoukeiryoukinn.Text, form.Lotona.Text, form.Lkodomo.Text,
-                      form.AdultCountValue.Text, form.ChildCountValue.Text})
+        Assert.Equal({"￥", "￥", "3", "￥", "￥", "￥", "人", "人"}, Labels(form))
     End Sub
 
     <Fact>

@@ -248,9 +248,20 @@ Public Class 印刷
 
 
                 ' Asking for another page makes the print system call this handler again, which
-                ' continues the scan from i + 1.
+                ' continues the scan from i + 1. It is asked for only while a later file up to 50
+                ' holds a saved record, so no blank sheet follows the last person.
                 If i < 50 Then
-                    e.HasMorePages = True
+                    For j As Integer = i + 1 To 50
+                        FileOpen(1, CurDir() & "\データ\" & CStr(j) & ".ini", OpenMode.Append)
+                        FileClose(1)
+                        FileOpen(1, CurDir() & "\データ\" & CStr(j) & ".ini", OpenMode.Input)
+                        If EOF(1) = False Then
+                            Input(1, as1)
+                            e.HasMorePages = CBool(as1)
+                        End If
+                        FileClose(1)
+                        If e.HasMorePages = True Then Exit For
+                    Next
                 Else
                     e.HasMorePages = False
                 End If

@@ -97,9 +97,8 @@ Public Class PrintTests
         Dim form = Open()
         Dim pages = PrintPages(form)
         Assert.Equal({"山田太郎", "鈴木花子"}, printedNames)
-        Assert.Equal(3, pages.Length)
+        Assert.Equal(2, pages.Length)
         Assert.False(IsBlank(pages(1)))
-        Assert.True(IsBlank(pages(2)))
         Assert.True(form.IsDisposed)
     End Sub
 

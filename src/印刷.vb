@@ -31,7 +31,7 @@ Public Class 印刷
         Close()
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sitei.CheckedChanged
+    Private Sub sitei_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sitei.CheckedChanged
         ' The page number can be edited only while single-page mode is selected.
         If sitei.Checked = True Then
             PageNumberBox.Enabled = True
@@ -40,7 +40,7 @@ Public Class 印刷
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles innsatubotann.Click
+    Private Sub innsatubotann_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles innsatubotann.Click
         innsatu.DocumentName = "バス料金"
         ' Print raises PrintPage for every page before it returns, so the form closes only after
         ' all sheets are sent.

@@ -63,10 +63,10 @@ Public Class 印刷
 
                 ' Opening in Append mode and closing at once creates the file if it is missing, so
                 ' the Input open below cannot fail on a person number that was never saved.
-                FileOpen(1, CurDir() & "\データ\" & CStr(i) & ".ini", OpenMode.Append)
+                FileOpen(1, CurDir() & "\データ\" & i & ".ini", OpenMode.Append)
                 FileClose(1)
                 'ファイルを開く
-                FileOpen(1, CurDir() & "\データ\" & CStr(i) & ".ini", OpenMode.Input)
+                FileOpen(1, CurDir() & "\データ\" & i & ".ini", OpenMode.Input)
                 ' Cleared before reading so an empty or new file counts as unsaved instead of
                 ' keeping the previous person's flag.
                 SavedCheck.Checked = False
@@ -244,7 +244,7 @@ Public Class 印刷
                     kingaku = 0
                 End If
 
-                e.Graphics.DrawString("￥" & CStr(kingaku), font21, Brushes.Black, 550, 550)
+                e.Graphics.DrawString("￥" & kingaku, font21, Brushes.Black, 550, 550)
 
 
                 ' Asking for another page makes the print system call this handler again, which
@@ -252,9 +252,9 @@ Public Class 印刷
                 ' holds a saved record, so no blank sheet follows the last person.
                 If i < 50 Then
                     For j As Integer = i + 1 To 50
-                        FileOpen(1, CurDir() & "\データ\" & CStr(j) & ".ini", OpenMode.Append)
+                        FileOpen(1, CurDir() & "\データ\" & j & ".ini", OpenMode.Append)
                         FileClose(1)
-                        FileOpen(1, CurDir() & "\データ\" & CStr(j) & ".ini", OpenMode.Input)
+                        FileOpen(1, CurDir() & "\データ\" & j & ".ini", OpenMode.Input)
                         If EOF(1) = False Then
                             Input(1, as1)
                             e.HasMorePages = CBool(as1)
@@ -270,15 +270,15 @@ Public Class 印刷
 
             ' The chosen number is used directly as the data file name, so page N prints person
             ' file N.ini.
-            Dim kugiri As Integer = Convert.ToInt32(PageNumberBox.Value)
+            Dim kugiri As Integer = PageNumberBox.Value
             ' These locals hide the form fields of the same names, so single-page printing leaves
             ' the all-pages state untouched.
             Dim kaisuu As Integer = 0
             Dim as1, an1, ahito1, ac1, ac2, ac3, ac4, ac5, ac6 As Object
             'ファイルを開く
-            FileOpen(1, CurDir() & "\データ\" & CStr(kugiri) & ".ini", OpenMode.Append)
+            FileOpen(1, CurDir() & "\データ\" & kugiri & ".ini", OpenMode.Append)
             FileClose(1)
-            FileOpen(1, CurDir() & "\データ\" & CStr(kugiri) & ".ini", OpenMode.Input)
+            FileOpen(1, CurDir() & "\データ\" & kugiri & ".ini", OpenMode.Input)
             '呼び出し
             If EOF(1) = False Then
                 Input(1, as1)
@@ -427,7 +427,7 @@ Public Class 印刷
                     kingaku = 0
                 End If
 
-                e.Graphics.DrawString("￥" & CStr(kingaku), font21, Brushes.Black, 550, 550)
+                e.Graphics.DrawString("￥" & kingaku, font21, Brushes.Black, 550, 550)
             End If
         End If
 
@@ -474,8 +474,8 @@ Public Class 印刷
 
             Input(1, otonanin)
             Input(1, kodomonin)
-            AdultCountValue.Text = CStr(otonanin) & "人"
-            ChildCountValue.Text = CStr(kodomonin) & "人"
+            AdultCountValue.Text = otonanin & "人"
+            ChildCountValue.Text = kodomonin & "人"
         End If
         '参照場所開放
         FileClose(1)
